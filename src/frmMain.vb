@@ -74,7 +74,7 @@ Public Class frmMain
                 Randomize()
                 ' Draw again until no offset repeats, so no question appears twice within a
                 ' chapter.
-                NumRegTemp = getArrRndNR(chapter_numinTest(i), 0, chapter_numinchapter(i) - 1)
+                NumRegTemp = getArrRndNR(chapter_numinTest(i), 1, chapter_numinchapter(i))
             Loop While IsDup(NumRegTemp)
             For j = 0 To chapter_numinTest(i) - 1
                 ' Chapter i's drawn offsets fill the slots starting at the sum of the earlier
