@@ -57,7 +57,7 @@ Public Class ExamTests
         Assert.Equal(Not IsDBNull(row("Image")), Ctl(form, "picImage").Visible)
     End Sub
 
-    ' Answers questions 1 to 99, the first of them rightly as many as given, the rest wrongly.
+    ' Answers questions 1 to 99: the first ones, as many as right says, rightly, the rest wrongly.
     Private Shared Sub Answer99(ByVal form As frmMain, ByVal temp As DataTable, ByVal right As Integer)
         For n As Integer = 1 To 99
             Dim answer As String = temp.Rows(n - 1)("Answer")
@@ -73,7 +73,8 @@ Public Class ExamTests
         AssertShows(form, temp, 1)
     End Sub
 
-    ' Answers the 100th question: the message box is modal, so a timer reads its text and closes it.
+    ' Answers the 100th question. The message box is modal, so a timer reads its text (Mono's message
+    ' box keeps it in msgbox_text) and closes it.
     Private Shared Function Finish(ByVal form As frmMain, ByVal letter As String) As String
         Dim message As String = Nothing
         Dim timer As New Timer()
