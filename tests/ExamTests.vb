@@ -17,6 +17,13 @@ Public Class ExamTests
         Return form
     End Function
 
+    ' The window shown with 开始测试 clicked.
+    Private Shared Function Started() As frmMain
+        Dim form As frmMain = Shown()
+        Click(form, "cmdStart")
+        Return form
+    End Function
+
     Private Shared Function Ctl(ByVal form As frmMain, ByVal name As String) As Control
         Return form.Controls(name)
     End Function
@@ -33,6 +40,10 @@ Public Class ExamTests
         Call New OleDb.OleDbDataAdapter(sql, connection).Fill(data, "Bank")
         connection.Close()
         Return data.Tables("Bank")
+    End Function
+
+    Private Shared Function Ids(ByVal temp As DataTable) As List(Of Integer)
+        Return temp.AsEnumerable().Select(Function(r) CInt(r("ID"))).ToList()
     End Function
 
     ' Checks the option of that letter; "" checks none.
@@ -111,23 +122,21 @@ Public Class ExamTests
 
     <Fact>
     Public Sub Quit_closes_the_window()
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Click(form, "cmdQuit")
         Assert.True(form.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub Start_draws_100_distinct_questions_by_chapter_and_shows_the_first()
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Dim temp As DataTable = Bank("select * from temp")
-        Dim ids = temp.AsEnumerable().Select(Function(r) CInt(r("ID"))).ToList()
-        Assert.Equal(100, ids.Count)
-        Assert.Equal(100, ids.Distinct().Count)
+        Dim drawn As List(Of Integer) = Ids(temp)
+        Assert.Equal(100, drawn.Count)
+        Assert.Equal(100, drawn.Distinct().Count)
         For c As Integer = 0 To 7
             Dim first As Integer = ChapterStart(c), last As Integer = ChapterStart(c + 1) - 1
-            Assert.Equal(ChapterQuota(c), ids.Where(Function(id) id >= first AndAlso id <= last).Count())
+            Assert.Equal(ChapterQuota(c), drawn.Where(Function(id) id >= first AndAlso id <= last).Count())
         Next
         Assert.False(Ctl(form, "Label1").Visible)
         Assert.False(Ctl(form, "cmdStart").Visible)
@@ -137,8 +146,7 @@ Public Class ExamTests
 
     <Fact>
     Public Sub Next_scores_only_the_right_answer_and_shows_the_next_question()
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Dim temp As DataTable = Bank("select * from temp")
         Dim score As Integer = 0
         For n As Integer = 1 To 99
@@ -158,8 +166,7 @@ Public Class ExamTests
     <InlineData(90, Pass)>
     <InlineData(89, Fail)>
     Public Sub The_100th_answer_passes_above_89_else_fails(ByVal right As Integer, ByVal expected As String)
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Dim temp As DataTable = Bank("select * from temp")
         Answer99(form, temp, right)
         Assert.Equal(expected, Finish(form, Wrong(temp.Rows(99)("Answer"))))
@@ -171,15 +178,14 @@ Public Class ExamTests
 
     <Fact>
     Public Sub Restart_draws_a_new_test_from_question_1()
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Dim before As DataTable = Bank("select * from temp")
         Answer99(form, before, 99)
         Finish(form, "")
         Click(form, "cmdRedo")
         Dim temp As DataTable = Bank("select * from temp")
         Assert.Equal(100, temp.Rows.Count)
-        Assert.NotEqual(before.AsEnumerable().Select(Function(r) r("ID")), temp.AsEnumerable().Select(Function(r) r("ID")))
+        Assert.NotEqual(Ids(before), Ids(temp))
         Assert.False(Ctl(form, "cmdRedo").Visible)
         AssertBegun(form, temp)
         form.Close()
@@ -187,12 +193,11 @@ Public Class ExamTests
 
     <Fact>
     Public Sub Draws_reach_the_first_and_last_question_of_every_chapter()
-        Dim form As frmMain = Shown()
-        Click(form, "cmdStart")
+        Dim form As frmMain = Started()
         Dim drawn As New HashSet(Of Integer)
         For draw As Integer = 1 To 250
             Dim temp As DataTable = Bank("select * from temp")
-            drawn.UnionWith(temp.AsEnumerable().Select(Function(r) CInt(r("ID"))))
+            drawn.UnionWith(Ids(temp))
             Answer99(form, temp, 0)
             Finish(form, "")
             Click(form, "cmdRedo")
