@@ -46,6 +46,7 @@ Public Class frmMain
             dbConnection.Open()
         Catch ex As Exception
             MsgBox(Err.Description)
+            Exit Sub
         End Try
         ' Options C and D are made visible again here because the last question of a previous test
         ' may have hidden them.
@@ -156,8 +157,8 @@ Public Class frmMain
         Do While i < Counter
             RndArray(i) = getRnd(N, M)
             Dim bDuplicate As Boolean = False
-            For k As Integer = 1 To i
-                If RndArray(k) = RndArray(i + 1) Then
+            For k As Integer = 0 To i - 1
+                If RndArray(k) = RndArray(i) Then
                     bDuplicate = True
                     Exit For
                 End If
