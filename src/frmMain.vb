@@ -1,7 +1,6 @@
 Imports System.IO
 
 Public Class frmMain
-    inherits system.windows.forms.form
     Dim dbConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Driver_License_Exam.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
     Dim dbConnection As OleDb.OleDbConnection = New OleDb.OleDbConnection(dbConnectionString)
     Dim Score As Integer
