@@ -92,7 +92,7 @@ Public Class frmMain
         Sql = "delete * from temp"
         cmd = New OleDb.OleDbCommand(Sql, dbConnection)
         cmd.ExecuteNonQuery()
-        For k = 0 To 99
+        For k = 0 To Number_OfTestItems - 1
             Sql = "insert into temp select * from exam where ID=?"
             cmd = New OleDb.OleDbCommand(Sql, dbConnection)
             cmd.Parameters.AddWithValue("@ID", NumReg(k))
@@ -204,7 +204,7 @@ Public Class frmMain
 
         ' Compared as text with column 7, so "No Answer" scores only if that column holds the same
         ' text.
-        If CStr(Answer) = Test_dset.Tables("New_Test").Rows(Num_in_Test - 1)(7) Then
+        If Answer = Test_dset.Tables("New_Test").Rows(Num_in_Test - 1)(7) Then
             Score = Score + 1
         End If
         lblScore.Text = "现得分：" + CStr(Score)
