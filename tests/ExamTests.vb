@@ -85,7 +85,7 @@ Public Class ExamTests
     End Sub
 
     ' Answers the 100th question. The message box is modal, so a timer reads its text (Mono's message
-    ' box keeps it in msgbox_text) and closes it.
+    ' box keeps it in msgbox_text) and closes it, on every tick until the answer returns.
     Private Shared Function Finish(ByVal form As frmMain, ByVal letter As String) As String
         Dim message As String = Nothing
         Dim timer As New Timer()
@@ -93,7 +93,6 @@ Public Class ExamTests
         AddHandler timer.Tick, Sub()
                                    For Each box As Form In Application.OpenForms
                                        If box IsNot form Then
-                                           timer.Stop()
                                            message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
                                            box.Close()
                                            Exit For
